@@ -33,4 +33,22 @@ Public Class frmCaisse2
     End Using
   End Sub
 
+  ''' <summary>
+  ''' Brings the module's database objects up to date: runs the module's script batch by batch (GO
+  ''' lines separate them), then tells the user.
+  ''' </summary>
+  Public Shared Sub UpdateExtModule()
+    Using cn As New SqlConnection(Syvoza.slConnect.defs.gDBConfigMgr.cxString)
+      cn.Open()
+      For Each batch In System.Text.RegularExpressions.Regex.Split(My.Resources.GarconUpdate, "^\s*GO\s*$", System.Text.RegularExpressions.RegexOptions.Multiline)
+        If batch.Trim() <> "" Then
+          Using cmd As New SqlCommand(batch, cn)
+            cmd.ExecuteNonQuery()
+          End Using
+        End If
+      Next
+    End Using
+    SyvozaMessage.Show(My.Resources.TxtModuleAJour, "Mise à jour", SyvozaMessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
+  End Sub
+
 End Class

@@ -37,5 +37,9 @@ Public Class frmDetail
     End Using
   End Sub
 
+  Public Shared Sub UpdateExtModule()
+    frmCaisse2.UpdateExtModule()
+  End Sub
+
 
 End Class

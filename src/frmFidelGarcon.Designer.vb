@@ -1673,7 +1673,7 @@ Partial Class frmFidelGarcon
         '
         Me.CheckBox34.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.CheckBox34.AutoSize = True
-        Me.CheckBox34.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DcGarconDataContextBindingSource, "IsValideBertrand", True))
+        Me.CheckBox34.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DcGarconDataContextBindingSource, "IsValideAnthony", True))
         Me.CheckBox34.Location = New System.Drawing.Point(285, 658)
         Me.CheckBox34.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
         Me.CheckBox34.Name = "CheckBox34"

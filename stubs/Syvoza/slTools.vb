@@ -1,0 +1,68 @@
+' Stand-in for the host framework's tools (Syvoza.slTools): list entries and SQL helpers.
+Imports System.Data.SqlClient
+
+Namespace Syvoza.slTools
+
+    ''' <summary>An entry of a list bound to a combo box (DisplayMember "Value", ValueMember "ID").</summary>
+    Public Class cListItem
+        Public ReadOnly Property Value As String
+        Public ReadOnly Property ID As Integer
+
+        Public Sub New(ByVal value As String, ByVal id As Integer)
+            Me.Value = value
+            Me.ID = id
+        End Sub
+
+        Public Overrides Function ToString() As String
+            Return Value
+        End Function
+    End Class
+
+    Public Class SqlUtils
+
+        ''' <summary>
+        ''' Runs a stored procedure. The arguments are name/value pairs; the last pair is the output
+        ''' parameter, whose value is returned.
+        ''' </summary>
+        Public Shared Function ExecReturnProc(ByVal procName As String, ParamArray args() As Object) As Object
+            Using cn As New SqlConnection(Syvoza.slConnect.defs.gDBConfigMgr.cxString), cmd As New SqlCommand(procName, cn)
+                cmd.CommandType = CommandType.StoredProcedure
+                AddParameters(cmd, args)
+                Dim result = cmd.Parameters(cmd.Parameters.Count - 1)
+                result.Direction = ParameterDirection.Output
+                cn.Open()
+                cmd.ExecuteNonQuery()
+                Return result.Value
+            End Using
+        End Function
+
+        ''' <summary>Runs a statement whose values are given as name/value pairs.</summary>
+        Public Shared Function ExecNonQuery(ByVal sql As String, ParamArray args() As Object) As Integer
+            Using cn As New SqlConnection(Syvoza.slConnect.defs.gDBConfigMgr.cxString), cmd As New SqlCommand(sql, cn)
+                AddParameters(cmd, args)
+                cn.Open()
+                Return cmd.ExecuteNonQuery()
+            End Using
+        End Function
+
+        ''' <summary>Reads the rows of a query whose values are given as name/value pairs.</summary>
+        Public Shared Function GetTable(ByVal sql As String, ParamArray args() As Object) As DataTable
+            Using cn As New SqlConnection(Syvoza.slConnect.defs.gDBConfigMgr.cxString), cmd As New SqlCommand(sql, cn)
+                AddParameters(cmd, args)
+                cn.Open()
+                Dim table As New DataTable
+                table.Load(cmd.ExecuteReader())
+                Return table
+            End Using
+        End Function
+
+        Private Shared Sub AddParameters(ByVal cmd As SqlCommand, ByVal args() As Object)
+            For i = 0 To args.Length - 2 Step 2
+                Dim v = args(i + 1)
+                If TypeOf v Is [Enum] Then v = Convert.ToInt32(v)
+                cmd.Parameters.AddWithValue("@" & CStr(args(i)), If(v, DBNull.Value))
+            Next
+        End Sub
+    End Class
+
+End Namespace
