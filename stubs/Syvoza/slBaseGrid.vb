@@ -32,14 +32,14 @@ Namespace Syvoza.slBaseGrid
     Public Class frmBaseRech
         Inherits frmBaseDlg
 
-        Protected WithEvents szDialog As New C1.Win.C1Sizer.C1Sizer With {.Dock = DockStyle.Fill}
-        Protected elemSel As New Label With {.Location = New Point(8, 8), .AutoSize = True}
-        Protected lblNoResult As New Label With {.Size = New Size(140, 20), .Visible = False}
-        Protected WithEvents btSearch As New Button With {.Text = "Rechercher"}
-        Protected gbResult As New GroupBox With {.Text = "Résultats"}
-        Protected WithEvents fgResult As New C1FlexGrid With {.Dock = DockStyle.Fill}
-        Protected WithEvents btClose As New Button With {.Text = "Fermer", .DialogResult = DialogResult.Cancel}
-        Protected WithEvents btPrint As New Button With {.Text = "Imprimer"}
+        Protected WithEvents szDialog As New C1.Win.C1Sizer.C1Sizer With {.Name = "szDialog", .Dock = DockStyle.Fill}
+        Protected elemSel As New Label With {.Name = "elemSel", .Location = New Point(8, 8), .AutoSize = True}
+        Protected lblNoResult As New Label With {.Name = "lblNoResult", .Size = New Size(140, 20), .Visible = False}
+        Protected WithEvents btSearch As New Button With {.Name = "btSearch", .Text = "Rechercher"}
+        Protected gbResult As New GroupBox With {.Name = "gbResult", .Text = "Résultats"}
+        Protected WithEvents fgResult As New C1FlexGrid With {.Name = "fgResult", .Dock = DockStyle.Fill}
+        Protected WithEvents btClose As New Button With {.Name = "btClose", .Text = "Fermer", .DialogResult = DialogResult.Cancel}
+        Protected WithEvents btPrint As New Button With {.Name = "btPrint", .Text = "Imprimer"}
         Protected C1StatusBar1 As New C1.Win.C1Ribbon.C1StatusBar With {.Dock = DockStyle.Bottom}
         Private ReadOnly progress As New ToolStripProgressBar
         Private ReadOnly status As New ToolStripStatusLabel
