@@ -67,12 +67,16 @@ INSERT INTO GARCON_Fidel (idCarteFidel, taille, Epaule, Bassin, Cuisse, CoupeVes
                                    Dim top = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso Not known.Contains(f))
                                    If top Is Nothing OrElse pending.Count = 0 Then Return
                                    known.Add(top)
-                                   Try
-                                       pending.Dequeue()(top)
-                                   Catch ex As Exception
-                                       failure = If(failure, ex)
-                                       top.Close()
-                                   End Try
+                                   Dim handler = pending.Dequeue()
+                                   ' Run outside the tick, so that a dialog the handler opens gets its own tick.
+                                   top.BeginInvoke(Sub()
+                                                       Try
+                                                           handler(top)
+                                                       Catch ex As Exception
+                                                           failure = If(failure, ex)
+                                                           top.Close()
+                                                       End Try
+                                                   End Sub)
                                End Sub
             t.Start()
             action()
@@ -83,6 +87,10 @@ INSERT INTO GARCON_Fidel (idCarteFidel, taille, Epaule, Bassin, Cuisse, CoupeVes
 
     Public Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
         Return DirectCast(parent.Controls.Find(name, True).Single(), T)
+    End Function
+
+    Public Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
     ''' <summary>The text a message dialog shows.</summary>

@@ -33,7 +33,7 @@ Namespace C1.Win.C1Input
         Inherits TextBox
         Implements ISupportInitialize
 
-        Private _value As Object = DBNull.Value
+        Private _value As Object
 
         Public Property DataType As Type = GetType(String)
         Public Property EmptyAsNull As Boolean
@@ -43,23 +43,23 @@ Namespace C1.Win.C1Input
         ''' <summary>Raised when Value changes; data binding listens to it.</summary>
         Public Event ValueChanged As EventHandler
 
-        ''' <summary>The typed value (DataType, or DBNull.Value when empty).</summary>
+        ''' <summary>The typed value (DataType, or Nothing when empty).</summary>
         <Bindable(True)>
         Public Property Value As Object
             Get
                 Return _value
             End Get
             Set(ByVal v As Object)
-                If v Is Nothing Then v = DBNull.Value
+                If IsDBNull(v) Then v = Nothing
                 _value = v
-                Text = If(IsDBNull(v), "", Convert.ToString(v, CultureInfo.CurrentCulture))
+                Text = Convert.ToString(v, CultureInfo.CurrentCulture)
                 RaiseEvent ValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
         ''' <summary>Leaving the field converts its text; a text that does not convert is refused with ErrorInfo's message.</summary>
         Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
-            Dim parsed As Object = DBNull.Value
+            Dim parsed As Object = Nothing
             Dim target As Type = If(Nullable.GetUnderlyingType(DataType), DataType)
             If Text.Trim().Length > 0 Then
                 Try
@@ -75,6 +75,10 @@ Namespace C1.Win.C1Input
                 Return
             End If
             If Not Equals(parsed, _value) Then Value = parsed
+            ' Mono's binding writes an empty value as DBNull, which a Nullable property refuses.
+            For Each b As Binding In DataBindings
+                b.DataSourceNullValue = Nothing
+            Next
             MyBase.OnValidating(e)
         End Sub
 
