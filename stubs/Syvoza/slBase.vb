@@ -47,6 +47,19 @@ Namespace Syvoza.slBase
         Public Sub SetIcon(ByVal image As Image)
             Icon = Icon.FromHandle(New Bitmap(image).GetHicon())
         End Sub
+
+        ''' <summary>Mono's font is taller than the designer's, and a label too short for its text shows nothing.</summary>
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            MyBase.OnLoad(e)
+            FitLabels(Me)
+        End Sub
+
+        Private Shared Sub FitLabels(ByVal parent As Control)
+            For Each c As Control In parent.Controls
+                If TypeOf c Is Label Then c.Height = Math.Max(c.Height, DirectCast(c, Label).PreferredHeight)
+                FitLabels(c)
+            Next
+        End Sub
     End Class
 
     Public Enum SyvozaMessageBoxButtons
