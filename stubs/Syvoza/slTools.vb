@@ -25,34 +25,35 @@ Namespace Syvoza.slTools
         ''' parameter, whose value is returned.
         ''' </summary>
         Public Shared Function ExecReturnProc(ByVal procName As String, ParamArray args() As Object) As Object
-            Using cn As New SqlConnection(Syvoza.slConnect.defs.gDBConfigMgr.cxString), cmd As New SqlCommand(procName, cn)
-                cmd.CommandType = CommandType.StoredProcedure
-                AddParameters(cmd, args)
-                Dim result = cmd.Parameters(cmd.Parameters.Count - 1)
-                result.Direction = ParameterDirection.Output
-                cn.Open()
-                cmd.ExecuteNonQuery()
-                Return result.Value
-            End Using
+            Return Run(procName, args, Function(cmd)
+                                           cmd.CommandType = CommandType.StoredProcedure
+                                           Dim result = cmd.Parameters(cmd.Parameters.Count - 1)
+                                           result.Direction = ParameterDirection.Output
+                                           cmd.ExecuteNonQuery()
+                                           Return result.Value
+                                       End Function)
         End Function
 
         ''' <summary>Runs a statement whose values are given as name/value pairs.</summary>
         Public Shared Function ExecNonQuery(ByVal sql As String, ParamArray args() As Object) As Integer
-            Using cn As New SqlConnection(Syvoza.slConnect.defs.gDBConfigMgr.cxString), cmd As New SqlCommand(sql, cn)
-                AddParameters(cmd, args)
-                cn.Open()
-                Return cmd.ExecuteNonQuery()
-            End Using
+            Return Run(sql, args, Function(cmd) cmd.ExecuteNonQuery())
         End Function
 
         ''' <summary>Reads the rows of a query whose values are given as name/value pairs.</summary>
         Public Shared Function GetTable(ByVal sql As String, ParamArray args() As Object) As DataTable
+            Return Run(sql, args, Function(cmd)
+                                      Dim table As New DataTable
+                                      table.Load(cmd.ExecuteReader())
+                                      Return table
+                                  End Function)
+        End Function
+
+        ''' <summary>Opens the host's database and hands work a command with the name/value pairs as parameters.</summary>
+        Private Shared Function Run(Of T)(ByVal sql As String, ByVal args() As Object, ByVal work As Func(Of SqlCommand, T)) As T
             Using cn As New SqlConnection(Syvoza.slConnect.defs.gDBConfigMgr.cxString), cmd As New SqlCommand(sql, cn)
                 AddParameters(cmd, args)
                 cn.Open()
-                Dim table As New DataTable
-                table.Load(cmd.ExecuteReader())
-                Return table
+                Return work(cmd)
             End Using
         End Function
 
