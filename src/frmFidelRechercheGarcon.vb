@@ -227,6 +227,7 @@ Public Class frmFidelRechercheGarcon
         DSFidelRech.Fill(tablesToFill)
 
         If currentDV.Count = 0 Then
+            EndDatabaseSearch()
             Return 0
         End If
 

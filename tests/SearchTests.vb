@@ -85,6 +85,7 @@ Public Class SearchTests
                             Env.Find(Of ComboBox)(f, "cbIntitule").SelectedValue = 2
                             Assert.Equal({}, SearchForm.Search(f))
                             Assert.Equal("Aucun résultat", Env.Find(Of Label)(f, "lblNoResult").Text)
+                            Assert.Equal(Cursors.Default, f.Cursor)
                         End Sub)
     End Sub
 

@@ -108,7 +108,6 @@ Namespace Syvoza.slBaseGrid
             lblNoResult.Visible = False
             fgResult.Rows.Count = fgResult.Rows.Fixed
             dataRows = FillGrid()
-            EndDatabaseSearch()
             progress.Value = 0
             If dataRows = 0 Then
                 lblNoResult.Text = "Aucun résultat"
@@ -123,6 +122,7 @@ Namespace Syvoza.slBaseGrid
             status.Text = "Recherche en cours..."
         End Sub
 
+        ''' <summary>Ends the wait state that BeginDatabaseSearch set; FillGrid calls it.</summary>
         Protected Sub EndDatabaseSearch()
             Cursor = Cursors.Default
             status.Text = ""
