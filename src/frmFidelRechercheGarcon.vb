@@ -546,8 +546,13 @@ Public Class frmFidelRechercheGarcon
 
         If chkAnniv.Checked Then
             ' Both bounds are inclusive and use the month*100+day encoding from EnterDateAnniv.
-            e.Filter.Add(New C1.Data.FilterCondition(DSFidelRech, currentDV.TableViewName, "moisNaiss >= " & anniversaireDu))
-            e.Filter.Add(New C1.Data.FilterCondition(DSFidelRech, currentDV.TableViewName, "moisNaiss <= " & anniversaireAu))
+            If anniversaireDu <= anniversaireAu Then
+                e.Filter.Add(New C1.Data.FilterCondition(DSFidelRech, currentDV.TableViewName, "moisNaiss >= " & anniversaireDu))
+                e.Filter.Add(New C1.Data.FilterCondition(DSFidelRech, currentDV.TableViewName, "moisNaiss <= " & anniversaireAu))
+            Else
+                ' A range across the new year runs from its start to 31 December, then from 1 January to its end.
+                e.Filter.Add(New C1.Data.FilterCondition(DSFidelRech, currentDV.TableViewName, "moisNaiss >= " & anniversaireDu & " or moisNaiss <= " & anniversaireAu))
+            End If
         End If
 
         Select Case cbEmail.SelectedIndex

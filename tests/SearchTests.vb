@@ -34,6 +34,13 @@ Public Module SearchForm
         Return Enumerable.Range(1, g.Rows.Count - 1).Select(Function(r) CInt(g(r, 0))).OrderBy(Function(n) n).ToArray()
     End Function
 
+    Public Sub SetBirthdays(ByVal dates As Form, ByVal start As Date, ByVal [end] As Date)
+        Dim d = DirectCast(dates, Syvoza.slCommun.frmEnterDates)
+        d.StartDate = start
+        d.EndDate = [end]
+        d.AcceptButton.PerformClick()
+    End Sub
+
     Public Function Grid(ByVal f As Form) As C1FlexGrid
         Return Env.Find(Of C1FlexGrid)(f, "fgResult")
     End Function
@@ -97,13 +104,12 @@ Public Class SearchTests
                             Assert.Equal({1, 3}, SearchForm.Search(f))
                             Assert.Contains("Anniversaire", SearchForm.Shown(f))
                             Assert.Equal(#3/15/1980#, SearchForm.Cell(f, 1, "Anniversaire"))
+                            Env.Find(Of CheckBox)(f, "chkAnniv").Checked = False
+                            Env.Find(Of CheckBox)(f, "chkAnniv").Checked = True
+                            Assert.Equal({1, 2}, SearchForm.Search(f))
                         End Sub,
-                        Sub(dates)
-                            Dim d = DirectCast(dates, Syvoza.slCommun.frmEnterDates)
-                            d.StartDate = #3/1/2026#
-                            d.EndDate = #6/30/2026#
-                            d.AcceptButton.PerformClick()
-                        End Sub)
+                        Sub(dates) SearchForm.SetBirthdays(dates, #3/1/2026#, #6/30/2026#),
+                        Sub(dates) SearchForm.SetBirthdays(dates, #11/1/2026#, #3/31/2027#))
     End Sub
 
     <Fact>
