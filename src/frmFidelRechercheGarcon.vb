@@ -197,9 +197,9 @@ Public Class frmFidelRechercheGarcon
     ''' "75" and "75001" pass, and "750" fails.
     ''' </summary>
     Private Function DepartementValueCheck(ByVal value As Object) As Boolean
-        Dim v = CStr(value).Length
+        Dim length = CStr(value).Length
 
-        Return v = 1 OrElse v = 2 OrElse v = 5
+        Return length = 1 OrElse length = 2 OrElse length = 5
     End Function
 
     Protected currentDV As C1.Data.C1DataView
