@@ -1,4 +1,4 @@
-' J1 (registration) and J8 (module update), through the start program's loading code; the SQL Server stand-in's error path.
+' Registration and the module update, through the start program's loading code; the SQL Server stand-in's error path.
 Imports System.Data.SqlClient
 Imports Xunit
 

@@ -1,4 +1,4 @@
-' J2: the extended profile of a card, opened by the client card's button through the callback InitModule set.
+' The extended profile of a card, opened by the client card's button through the callback InitModule set.
 Imports C1.Win.C1Input
 Imports extGarcon
 Imports Xunit

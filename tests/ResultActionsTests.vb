@@ -1,4 +1,4 @@
-' J4-J7: what the search form does with its result: print the list, queue the cards for printing,
+' What the search form does with its result: print the list, queue the cards for printing,
 ' show the observations column, open a card.
 Imports System.IO
 Imports Xunit

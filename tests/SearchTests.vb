@@ -1,4 +1,4 @@
-' J3: the extended card search, opened from the "Recherche étendue" menu entry, on the test data.
+' The extended card search, opened from the "Recherche étendue" menu entry, on the test data.
 Imports C1.Win.C1FlexGrid
 Imports Xunit
 
